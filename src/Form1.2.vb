@@ -1,0 +1,214 @@
+Imports System.Drawing
+Imports System.Resources
+Imports System.IO
+Imports System.Net
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region "Preparations before running the GUI"
+
+#End Region
+
+#Region "Coding"
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        Dim obj_Writer As StreamWriter
+
+        Dim SaveFileDialog1 As New System.Windows.Forms.SaveFileDialog()
+        SaveFileDialog1.Filter = "Plain Text Files (*.txt)|*.txt|All files (*.*)|*.*"
+        SaveFileDialog1.CheckPathExists = True
+        SaveFileDialog1.Title = "Simple Key - Save Product Keys To File."
+        SaveFileDialog1.ShowDialog(Me)
+        Try
+            ' If the dialog is cancelled, FileName stays empty, AppendText throws and the empty
+            ' Catch ends the handler with nothing written. AppendText adds to an existing file, so
+            ' saving twice to one file keeps the earlier keys.
+            obj_Writer = File.AppendText(SaveFileDialog1.FileName)
+            obj_Writer.Write(TextBox1.Text)
+            obj_Writer.Flush()
+            obj_Writer.Close()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        Shutdown()
+    End Sub
+
+    Private Sub DisclaimerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DisclaimerToolStripMenuItem.Click
+        If File.Exists(_Info.AppDirectory & "\Disclaimer.txt") Then
+
+            Try
+                ' Starting a .txt path goes through the shell, so it opens in whatever program is
+                ' associated with text files.
+                Dim psiOpt1 As New System.Diagnostics.ProcessStartInfo(_Info.AppDirectory & "/Disclaimer.txt")
+                psiOpt1.WindowStyle = ProcessWindowStyle.Normal
+                Process.Start(psiOpt1)
+            Catch ex As IOException
+                MessageBox.Show("cannot be found.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End Try
+        Else
+            MessageBox.Show("The Disclaimer.txt file cannot be found.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End If
+    End Sub
+
+    Private Sub SupportedSoftwareToolStripMenuItem1_Click_1(sender As System.Object, e As System.EventArgs) Handles SupportedSoftwareToolStripMenuItem1.Click
+        ' With the default shell execute of .NET Framework, a URL opens in the user's default
+        ' browser.
+        Process.Start("http://simplekey-site.example/simpleKey/supportedprograms.htm")
+    End Sub
+
+    Private Sub HelpToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
+
+    End Sub
+
+    Private Sub AboutToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem1.Click
+        About.Show()
+    End Sub
+
+    Private Sub AntiSpamVirusPolicyToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs)
+        If File.Exists(_Info.AppDirectory & "\data\english\Docs\antisvp.txt") Then
+
+            Try
+                Dim psiOpt1 As New System.Diagnostics.ProcessStartInfo(_Info.AppDirectory & "\data\english\Docs\antisvp.txt")
+                psiOpt1.WindowStyle = ProcessWindowStyle.Normal
+                Process.Start(psiOpt1)
+            Catch ex As IOException
+                MessageBox.Show("antisvp.txt cannot be found.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End Try
+        Else
+            MessageBox.Show("The antisvp.txt file cannot be found.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        End If
+    End Sub
+
+
+    Private Sub RegeditToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RegeditToolStripMenuItem.Click
+        ' Any failure to start the program is ignored without a message.
+        On Error Resume Next
+        Dim launch As String
+        launch = "regedt32.exe"
+        Process.Start(launch)
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
+        Process.Start("http://simplekey-update.example")
+    End Sub
+
+    Protected Sub Shutdown()
+        ' Hiding the icon before exit keeps a stale tray icon from staying in the notification
+        ' area after the process ends.
+        NotifyIcon1.Visible = False
+        Application.Exit()
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles UpdateToolStripMenuItem1.Click
+        ' Tray mode shows only the icon while the form is hidden. Double-clicking the icon or
+        ' ToolStripMenuItem1 brings the form back and hides the icon again.
+        Hide()
+        NotifyIcon1.Visible = True
+        NotifyIcon1.Text = "Simple Key 2.0.0.4"
+    End Sub
+
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' The icon starts hidden and is shown only while the form is hidden.
+        NotifyIcon1.Visible = False
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Shutdown()
+    End Sub
+
+    Private Sub ntfSystemInfo_DoubleClick(sender As Object, e As System.EventArgs) Handles NotifyIcon1.DoubleClick
+        NotifyIcon1.Visible = False
+        Show()
+    End Sub
+
+    Private Sub RegistryEditorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RegistryEditorToolStripMenuItem.Click
+        On Error Resume Next
+        Dim launch As String
+        launch = "regedt32.exe"
+        Process.Start(launch)
+    End Sub
+
+    Private Sub TaskManagerToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles TaskManagerToolStripMenuItem1.Click
+        On Error Resume Next
+        Dim launch As String
+        launch = "taskmgr.exe"
+        Process.Start(launch)
+    End Sub
+
+    Private Sub TaskManagerToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles TaskManagerToolStripMenuItem2.Click
+        On Error Resume Next
+        Dim launch As String
+        launch = "taskmgr.exe"
+        Process.Start(launch)
+    End Sub
+
+    Private Sub RegeditToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles RegeditToolStripMenuItem1.Click
+        On Error Resume Next
+        Dim launch As String
+        launch = "regedt32.exe"
+        Process.Start(launch)
+    End Sub
+
+    Private Sub NotePadToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles NotePadToolStripMenuItem1.Click
+        On Error Resume Next
+        Dim launch As String
+        launch = "notepad.exe"
+        Process.Start(launch)
+    End Sub
+
+    Private Sub WebsiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WebsiteToolStripMenuItem.Click
+        Process.Start("http://simplekey-site.example/simpleKey/")
+    End Sub
+
+    Private Sub UpdateToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles UpdateToolStripMenuItem2.Click
+        Dim m_strProgramVersion As String
+        Dim mbresult As Integer
+        Dim newVersion As String
+        Dim client As New WebClient
+
+        ' This literal and the tray tooltip text in UpdateToolStripMenuItem1_Click carry the same
+        ' version and must be changed together.
+        m_strProgramVersion = "2.0.0.4"
+        ' Runs on the UI thread, so the window stays unresponsive until the download returns.
+        newVersion = client.DownloadString("http://simplekey-site.example/simpleKey/file/fileversion.txt")
+
+        ' Both sides are strings, so this is a string comparison under the file's Option Compare
+        ' setting, not a numeric one per dotted part.
+        If newVersion > m_strProgramVersion Then
+            mbresult = MessageBox.Show("There is a new verison available." & vbCrLf &
+                   "Would you like to download the latest update?", "Simple Key Updater",
+                   MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            ' MessageBox.Show returns a DialogResult, and this test against MsgBoxResult.Yes holds
+            ' because both enums give Yes the value 6.
+            If mbresult = MsgBoxResult.Yes Then
+                Process.Start("http://simplekey-site.example/simpleKey/file/SimpleKey.zip")
+            Else
+                Exit Sub
+            End If
+        Else
+            MessageBox.Show("There is no new version available!", "Simple Key Updater", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        NotifyIcon1.Visible = False
+        Show()
+    End Sub
+
+#End Region
+
+    Private Sub LoadHiveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LoadHiveToolStripMenuItem.Click
+        MsgBox("Sorry, Comming Soon.")
+    End Sub
+
+    Private Sub SuggestSoftwareToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SuggestSoftwareToolStripMenuItem.Click
+        Process.Start("http://simplekey-site.example/simpleKey/suggest.htm")
+    End Sub
+
+    Private Sub EULAToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles EULAToolStripMenuItem1.Click
+        eula.Show()
+    End Sub
+
+End Class
