@@ -1,0 +1,3 @@
+Public Class InformationClass1
+
+End Class
