@@ -11,6 +11,10 @@ Partial Public Class Form1
 #End Region
 
 #Region "Coding"
+    Private Sub Scan1_Click(sender As System.Object, e As System.EventArgs) Handles Scan1.Click
+        TextBox1.Text = String.Join(vbCrLf, _Info1.ProductKeys())
+    End Sub
+
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim obj_Writer As StreamWriter
 
