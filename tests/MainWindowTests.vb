@@ -2,13 +2,7 @@ Imports System.IO
 Imports Xunit
 
 Public Class MainWindowTests
-    Implements IDisposable
-
-    Private ReadOnly _window As Form1 = StartMainWindow()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _window.Close()
-    End Sub
+    Inherits MainWindowTest
 
     <Fact>
     Public Sub StartShowsTheWindowWithTheTrayIconHidden()

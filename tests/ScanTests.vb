@@ -2,17 +2,12 @@ Imports Microsoft.Win32
 Imports Xunit
 
 Public Class ScanTests
-    Implements IDisposable
+    Inherits MainWindowTest
 
     Private Const Windows As String = "SOFTWARE\Microsoft\Windows NT\CurrentVersion"
-    Private ReadOnly _window As Form1 = StartMainWindow()
 
     Public Sub New()
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE", False)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _window.Close()
     End Sub
 
     ''' <summary>

@@ -96,3 +96,17 @@ Module TestMachine
     End Function
 
 End Module
+
+''' <summary>
+''' A test of the main window: the window is shown before each test and closed after it.
+''' </summary>
+Public MustInherit Class MainWindowTest
+    Implements IDisposable
+
+    Protected ReadOnly _window As Form1 = StartMainWindow()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _window.Close()
+    End Sub
+
+End Class

@@ -2,13 +2,7 @@ Imports System.IO
 Imports Xunit
 
 Public Class ToolsAndUpdateTests
-    Implements IDisposable
-
-    Private ReadOnly _window As Form1 = StartMainWindow()
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _window.Close()
-    End Sub
+    Inherits MainWindowTest
 
     ''' <summary>
     ''' Clicks item and returns the name that the tool's stand-in reports when it starts.
