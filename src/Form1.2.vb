@@ -22,16 +22,15 @@ Partial Public Class Form1
         SaveFileDialog1.Filter = "Plain Text Files (*.txt)|*.txt|All files (*.*)|*.*"
         SaveFileDialog1.CheckPathExists = True
         SaveFileDialog1.Title = "Simple Key - Save Product Keys To File."
-        SaveFileDialog1.ShowDialog(Me)
+        If SaveFileDialog1.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
         Try
-            ' If the dialog is cancelled, FileName stays empty, AppendText throws and the empty
-            ' Catch ends the handler with nothing written. AppendText adds to an existing file, so
-            ' saving twice to one file keeps the earlier keys.
+            ' AppendText adds to an existing file, so saving twice to one file keeps the earlier keys.
             obj_Writer = File.AppendText(SaveFileDialog1.FileName)
             obj_Writer.Write(TextBox1.Text)
             obj_Writer.Flush()
             obj_Writer.Close()
         Catch ex As Exception
+            MessageBox.Show("The product keys could not be saved." & vbCrLf & ex.Message, Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
 
@@ -176,11 +175,17 @@ Partial Public Class Form1
         ' version and must be changed together.
         m_strProgramVersion = "2.0.0.4"
         ' Runs on the UI thread, so the window stays unresponsive until the download returns.
-        newVersion = client.DownloadString("http://simplekey-site.example/simpleKey/file/fileversion.txt")
+        Try
+            newVersion = client.DownloadString("http://simplekey-site.example/simpleKey/file/fileversion.txt")
+        Catch ex As WebException
+            MessageBox.Show("The latest version could not be checked." & vbCrLf & ex.Message, "Simple Key Updater", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End Try
 
-        ' Both sides are strings, so this is a string comparison under the file's Option Compare
-        ' setting, not a numeric one per dotted part.
-        If newVersion > m_strProgramVersion Then
+        ' Both sides are compared as versions, number by number, so a line break after the site's
+        ' version or a two-digit part doesn't change the order.
+        Dim latest As Version = Nothing
+        If Version.TryParse(newVersion.Trim(), latest) AndAlso latest > New Version(m_strProgramVersion) Then
             mbresult = MessageBox.Show("There is a new verison available." & vbCrLf &
                    "Would you like to download the latest update?", "Simple Key Updater",
                    MessageBoxButtons.YesNo, MessageBoxIcon.Question)

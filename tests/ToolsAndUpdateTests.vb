@@ -31,8 +31,20 @@ Public Class ToolsAndUpdateTests
         File.WriteAllText(SiteVersionFile, "2.0.0.4")
         Assert.Equal("There is no new version available!", AnswerMessage(AddressOf _window.UpdateToolStripMenuItem2.PerformClick, DialogResult.OK))
 
+        File.WriteAllText(SiteVersionFile, "2.0.0.4" & vbLf)
+        Assert.Equal("There is no new version available!", AnswerMessage(AddressOf _window.UpdateToolStripMenuItem2.PerformClick, DialogResult.OK))
+
         File.WriteAllText(SiteVersionFile, "2.0.0.5")
         Assert.Contains("Would you like to download the latest update?", AnswerMessage(AddressOf _window.UpdateToolStripMenuItem2.PerformClick, DialogResult.No))
+
+        File.WriteAllText(SiteVersionFile, "2.0.0.10")
+        Assert.Contains("Would you like to download the latest update?", AnswerMessage(AddressOf _window.UpdateToolStripMenuItem2.PerformClick, DialogResult.No))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateTellsWhenTheSiteHasNoVersion()
+        File.Delete(SiteVersionFile)
+        Assert.StartsWith("The latest version could not be checked.", AnswerMessage(AddressOf _window.UpdateToolStripMenuItem2.PerformClick, DialogResult.OK))
     End Sub
 
 End Class
