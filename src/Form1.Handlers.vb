@@ -12,7 +12,7 @@ Partial Public Class Form1
 
 #Region "Coding"
     Private Sub Scan1_Click(sender As System.Object, e As System.EventArgs) Handles Scan1.Click
-        TextBox1.Text = String.Join(vbCrLf, _Info1.ProductKeys())
+        TextBox1.Text = String.Join(vbCrLf, _ProductKeyReader.ProductKeys())
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click

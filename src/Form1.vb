@@ -13,7 +13,7 @@ Partial Public Class Form1
     ''' not touch any control field, which is still Nothing at that point.
     ''' </summary>
     Private _Info As New InformationClass()
-    Private _Info1 As New InformationClass1()
+    Private _ProductKeyReader As New ProductKeyReader()
 
     ''' <summary>
     ''' Every control field stays Nothing until InitializeComponent runs, so any setup that uses

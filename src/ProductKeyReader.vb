@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-Public Class InformationClass1
+Public Class ProductKeyReader
 
     ' The 24 characters a product key is written in, in the order of their digit values.
     Private Const KeyChars As String = "BCDFGHJKMPQRTVWXY2346789"
