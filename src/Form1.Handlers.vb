@@ -44,9 +44,9 @@ Partial Public Class Form1
             Try
                 ' Starting a .txt path goes through the shell, so it opens in whatever program is
                 ' associated with text files.
-                Dim psiOpt1 As New System.Diagnostics.ProcessStartInfo(_Info.AppDirectory & "/Disclaimer.txt")
-                psiOpt1.WindowStyle = ProcessWindowStyle.Normal
-                Process.Start(psiOpt1)
+                Dim startInfo As New System.Diagnostics.ProcessStartInfo(_Info.AppDirectory & "/Disclaimer.txt")
+                startInfo.WindowStyle = ProcessWindowStyle.Normal
+                Process.Start(startInfo)
             Catch ex As IOException
                 MessageBox.Show("cannot be found.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
@@ -73,9 +73,9 @@ Partial Public Class Form1
         If File.Exists(_Info.AppDirectory & "\data\english\Docs\antisvp.txt") Then
 
             Try
-                Dim psiOpt1 As New System.Diagnostics.ProcessStartInfo(_Info.AppDirectory & "\data\english\Docs\antisvp.txt")
-                psiOpt1.WindowStyle = ProcessWindowStyle.Normal
-                Process.Start(psiOpt1)
+                Dim startInfo As New System.Diagnostics.ProcessStartInfo(_Info.AppDirectory & "\data\english\Docs\antisvp.txt")
+                startInfo.WindowStyle = ProcessWindowStyle.Normal
+                Process.Start(startInfo)
             Catch ex As IOException
                 MessageBox.Show("antisvp.txt cannot be found.", Application.ProductName, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
@@ -121,7 +121,7 @@ Partial Public Class Form1
         Shutdown()
     End Sub
 
-    Private Sub ntfSystemInfo_DoubleClick(sender As Object, e As System.EventArgs) Handles NotifyIcon1.DoubleClick
+    Private Sub NotifyIcon1_DoubleClick(sender As Object, e As System.EventArgs) Handles NotifyIcon1.DoubleClick
         NotifyIcon1.Visible = False
         Show()
     End Sub
@@ -166,14 +166,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub UpdateToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles UpdateToolStripMenuItem2.Click
-        Dim m_strProgramVersion As String
+        Dim programVersion As String
         Dim mbresult As Integer
         Dim newVersion As String
         Dim client As New WebClient
 
         ' This literal and the tray tooltip text in UpdateToolStripMenuItem1_Click carry the same
         ' version and must be changed together.
-        m_strProgramVersion = "2.0.0.4"
+        programVersion = "2.0.0.4"
         ' Runs on the UI thread, so the window stays unresponsive until the download returns.
         Try
             newVersion = client.DownloadString("http://simplekey-site.example/simpleKey/file/fileversion.txt")
@@ -185,7 +185,7 @@ Partial Public Class Form1
         ' Both sides are compared as versions, number by number, so a line break after the site's
         ' version or a two-digit part doesn't change the order.
         Dim latest As Version = Nothing
-        If Version.TryParse(newVersion.Trim(), latest) AndAlso latest > New Version(m_strProgramVersion) Then
+        If Version.TryParse(newVersion.Trim(), latest) AndAlso latest > New Version(programVersion) Then
             mbresult = MessageBox.Show("There is a new verison available." & vbCrLf &
                    "Would you like to download the latest update?", "Simple Key Updater",
                    MessageBoxButtons.YesNo, MessageBoxIcon.Question)
