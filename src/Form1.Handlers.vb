@@ -88,9 +88,7 @@ Partial Public Class Form1
     Private Sub RegeditToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RegeditToolStripMenuItem.Click
         ' Any failure to start the program is ignored without a message.
         On Error Resume Next
-        Dim launch As String
-        launch = "regedt32.exe"
-        Process.Start(launch)
+        Process.Start("regedt32.exe")
     End Sub
 
     Private Sub UpdateToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
@@ -128,37 +126,27 @@ Partial Public Class Form1
 
     Private Sub RegistryEditorToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RegistryEditorToolStripMenuItem.Click
         On Error Resume Next
-        Dim launch As String
-        launch = "regedt32.exe"
-        Process.Start(launch)
+        Process.Start("regedt32.exe")
     End Sub
 
     Private Sub TaskManagerToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles TaskManagerToolStripMenuItem1.Click
         On Error Resume Next
-        Dim launch As String
-        launch = "taskmgr.exe"
-        Process.Start(launch)
+        Process.Start("taskmgr.exe")
     End Sub
 
     Private Sub TaskManagerToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles TaskManagerToolStripMenuItem2.Click
         On Error Resume Next
-        Dim launch As String
-        launch = "taskmgr.exe"
-        Process.Start(launch)
+        Process.Start("taskmgr.exe")
     End Sub
 
     Private Sub RegeditToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles RegeditToolStripMenuItem1.Click
         On Error Resume Next
-        Dim launch As String
-        launch = "regedt32.exe"
-        Process.Start(launch)
+        Process.Start("regedt32.exe")
     End Sub
 
     Private Sub NotePadToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles NotePadToolStripMenuItem1.Click
         On Error Resume Next
-        Dim launch As String
-        launch = "notepad.exe"
-        Process.Start(launch)
+        Process.Start("notepad.exe")
     End Sub
 
     Private Sub WebsiteToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WebsiteToolStripMenuItem.Click
@@ -167,7 +155,7 @@ Partial Public Class Form1
 
     Private Sub UpdateToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles UpdateToolStripMenuItem2.Click
         Dim programVersion As String
-        Dim mbresult As Integer
+        Dim mbresult As DialogResult
         Dim newVersion As String
         Dim client As New WebClient
 
@@ -189,9 +177,7 @@ Partial Public Class Form1
             mbresult = MessageBox.Show("There is a new verison available." & vbCrLf &
                    "Would you like to download the latest update?", "Simple Key Updater",
                    MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            ' MessageBox.Show returns a DialogResult, and this test against MsgBoxResult.Yes holds
-            ' because both enums give Yes the value 6.
-            If mbresult = MsgBoxResult.Yes Then
+            If mbresult = DialogResult.Yes Then
                 Process.Start("http://simplekey-site.example/simpleKey/file/SimpleKey.zip")
             Else
                 Exit Sub
